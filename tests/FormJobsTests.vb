@@ -1,5 +1,6 @@
 Imports System.Reflection
 
+' One test at a time: the lock tests change the working directory, and all forms share one display.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
