@@ -12,28 +12,28 @@ Public Class Form1
     End Sub
     ''' <summary>
     ''' A view starts loading only when its tab is entered, so the other accounts load nothing at
-    ''' startup.
+    ''' startup; a view that already holds a movie keeps it, so its account's session goes on.
     ''' </summary>
     Private Sub TabPage2_Enter(sender As Object, e As System.EventArgs) Handles TabPage2.Enter
-        AxShockwaveFlash2.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
+        If AxShockwaveFlash2.Movie = "" Then AxShockwaveFlash2.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
     End Sub
     Private Sub TabPage3_Enter(sender As Object, e As System.EventArgs) Handles TabPage3.Enter
-        AxShockwaveFlash3.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
+        If AxShockwaveFlash3.Movie = "" Then AxShockwaveFlash3.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
     End Sub
     Private Sub TabPage4_Enter(sender As Object, e As System.EventArgs) Handles TabPage4.Enter
-        AxShockwaveFlash4.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
+        If AxShockwaveFlash4.Movie = "" Then AxShockwaveFlash4.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
     End Sub
     Private Sub TabPage5_Enter(sender As Object, e As System.EventArgs) Handles TabPage5.Enter
-        AxShockwaveFlash5.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
+        If AxShockwaveFlash5.Movie = "" Then AxShockwaveFlash5.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
     End Sub
     Private Sub TabPage6_Enter(sender As Object, e As System.EventArgs) Handles TabPage6.Enter
-        AxShockwaveFlash6.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
+        If AxShockwaveFlash6.Movie = "" Then AxShockwaveFlash6.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
     End Sub
     Private Sub TabPage7_Enter(sender As Object, e As System.EventArgs) Handles TabPage7.Enter
-        AxShockwaveFlash7.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
+        If AxShockwaveFlash7.Movie = "" Then AxShockwaveFlash7.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
     End Sub
     Private Sub TabPage8_Enter(sender As Object, e As System.EventArgs) Handles TabPage8.Enter
-        AxShockwaveFlash8.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
+        If AxShockwaveFlash8.Movie = "" Then AxShockwaveFlash8.Movie = Environ("ProgramFiles") & "\Dofus\loader.swf"
     End Sub
 
     Private Sub AxShockwaveFlash1_Enter(sender As Object, e As System.EventArgs) Handles AxShockwaveFlash1.Enter

@@ -45,6 +45,11 @@ Public Class FormJobsTests
                 Assert.Equal("", View.Movie)
                 Raise(Part(Of TabPage)(form, "TabPage" & i), "OnEnter", EventArgs.Empty)
                 Assert.Equal(Loader, View.Movie)
+                ' Entering it again, as its F-key does, must not reload the view: the stand-in shows
+                ' no reload of the same path, so the view is given another movie to see it kept.
+                View.Movie = "session.swf"
+                Raise(Part(Of TabPage)(form, "TabPage" & i), "OnEnter", EventArgs.Empty)
+                Assert.Equal("session.swf", View.Movie)
             Next
             Assert.Equal("", Part(Of AxShockwaveFlashObjects.AxShockwaveFlash)(form, "AxShockwaveFlash1").Movie)
         End Using
