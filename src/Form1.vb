@@ -110,6 +110,7 @@ Public Class Form1
             End If
             Ligne = Reader.ReadLine()
         End While
+        Reader.Close()
         If Ok = False Then
             ' Always removes index 1, so the first tab stays. With the eight designer tabs this
             ' runs seven times and leaves only TabP, so the count check stops it before the limit
