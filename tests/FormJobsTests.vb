@@ -42,13 +42,14 @@ Public Class FormJobsTests
         Using form As New Form1()
             For i = 2 To 8
                 Dim View = Part(Of AxShockwaveFlashObjects.AxShockwaveFlash)(form, "AxShockwaveFlash" & i)
+                Dim Page = Part(Of TabPage)(form, "TabPage" & i)
                 Assert.Equal("", View.Movie)
-                Raise(Part(Of TabPage)(form, "TabPage" & i), "OnEnter", EventArgs.Empty)
+                Raise(Page, "OnEnter", EventArgs.Empty)
                 Assert.Equal(Loader, View.Movie)
                 ' Entering it again, as its F-key does, must not reload the view: the stand-in shows
                 ' no reload of the same path, so the view is given another movie to see it kept.
                 View.Movie = "session.swf"
-                Raise(Part(Of TabPage)(form, "TabPage" & i), "OnEnter", EventArgs.Empty)
+                Raise(Page, "OnEnter", EventArgs.Empty)
                 Assert.Equal("session.swf", View.Movie)
             Next
             Assert.Equal("", Part(Of AxShockwaveFlashObjects.AxShockwaveFlash)(form, "AxShockwaveFlash1").Movie)
