@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.TabControl1 = New System.Windows.Forms.TabControl()
-        Me.TabP = New System.Windows.Forms.TabPage()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.AxShockwaveFlash1 = New AxShockwaveFlashObjects.AxShockwaveFlash()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.AxShockwaveFlash2 = New AxShockwaveFlashObjects.AxShockwaveFlash()
@@ -42,7 +42,7 @@ Partial Class Form1
         Me.AxShockwaveFlash8 = New AxShockwaveFlashObjects.AxShockwaveFlash()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TabControl1.SuspendLayout()
-        Me.TabP.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
         CType(Me.AxShockwaveFlash1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage2.SuspendLayout()
         CType(Me.AxShockwaveFlash2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -62,7 +62,7 @@ Partial Class Form1
         '
         'TabControl1
         '
-        Me.TabControl1.Controls.Add(Me.TabP)
+        Me.TabControl1.Controls.Add(Me.TabPage1)
         Me.TabControl1.Controls.Add(Me.TabPage2)
         Me.TabControl1.Controls.Add(Me.TabPage3)
         Me.TabControl1.Controls.Add(Me.TabPage4)
@@ -76,16 +76,16 @@ Partial Class Form1
         Me.TabControl1.Size = New System.Drawing.Size(742, 583)
         Me.TabControl1.TabIndex = 0
         '
-        'TabP
+        'TabPage1
         '
-        Me.TabP.Controls.Add(Me.AxShockwaveFlash1)
-        Me.TabP.Location = New System.Drawing.Point(4, 22)
-        Me.TabP.Name = "TabP"
-        Me.TabP.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabP.Size = New System.Drawing.Size(734, 557)
-        Me.TabP.TabIndex = 0
-        Me.TabP.Text = "Compte N°1"
-        Me.TabP.UseVisualStyleBackColor = True
+        Me.TabPage1.Controls.Add(Me.AxShockwaveFlash1)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage1.Size = New System.Drawing.Size(734, 557)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "Compte N°1"
+        Me.TabPage1.UseVisualStyleBackColor = True
         '
         'AxShockwaveFlash1
         '
@@ -250,7 +250,7 @@ Partial Class Form1
         Me.Name = "Form1"
         Me.Text = "Dofus -MultiCompte-"
         Me.TabControl1.ResumeLayout(False)
-        Me.TabP.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
         CType(Me.AxShockwaveFlash1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage2.ResumeLayout(False)
         CType(Me.AxShockwaveFlash2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -271,7 +271,7 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
-    Friend WithEvents TabP As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents AxShockwaveFlash1 As AxShockwaveFlashObjects.AxShockwaveFlash
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage

@@ -7,7 +7,7 @@ Imports System.Text.RegularExpressions
 ''' </summary>
 Public Class Form1
 
-    Private Sub TabPage1_Enter(sender As System.Object, e As System.EventArgs) Handles TabP.Enter
+    Private Sub TabPage1_Enter(sender As System.Object, e As System.EventArgs) Handles TabPage1.Enter
 
     End Sub
     ''' <summary>
@@ -42,7 +42,7 @@ Public Class Form1
         ' KeyPreview is set in the designer, so these keys reach the form even when a Flash view
         ' has focus. KeyData includes modifiers, so Shift+F1 and the like are not matched.
         If e.KeyData = Keys.F1 Then
-            TabControl1.SelectedTab = TabP
+            TabControl1.SelectedTab = TabPage1
             ' Stops the function key from also reaching the focused control.
             e.SuppressKeyPress = True
 
@@ -113,7 +113,7 @@ Public Class Form1
         Reader.Close()
         If Ok = False Then
             ' Always removes index 1, so the first tab stays. With the eight designer tabs this
-            ' runs seven times and leaves only TabP, so the count check stops it before the limit
+            ' runs seven times and leaves only TabPage1, so the count check stops it before the limit
             ' of 9 does.
             While Nbr < 9 AndAlso Me.TabControl1.TabPages.Count > 1
                 Me.TabControl1.TabPages.RemoveAt(1)
