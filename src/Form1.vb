@@ -95,11 +95,8 @@ Public Class Form1
             Me.Close()
         End If
         ' This relative path resolves against the current working directory, and a missing file
-        ' throws from ReadAllLines.
+        ' throws from the StreamReader.
         Dim Chemin As String = "config.xml"
-        Dim compteur As Integer = 0
-        Dim allLines() As String = File.ReadAllLines(Chemin)
-        Dim lineCount As Integer = allLines.Length
         Dim Reader As StreamReader = New StreamReader(Chemin)
         Dim Ligne As String = Reader.ReadLine
         While Ligne IsNot Nothing
